@@ -10,7 +10,12 @@ if ! ls /usr/lib/postgresql/*/bin/postgres >/dev/null 2>&1; then
 fi
 version=$(ls /usr/lib/postgresql | sort -n | tail -n 1)
 pg_lsclusters -h | grep -q "^$version main " || pg_createcluster "$version" main
-echo "listen_addresses = '127.0.0.1'" > "/etc/postgresql/$version/main/conf.d/ralveza.conf"
+conf=/etc/postgresql/$version/main/conf.d/ralveza.conf
+if [ ! -f "$conf" ]; then
+    # A cluster that the install started listens on localhost until it starts again.
+    echo "listen_addresses = '127.0.0.1'" > "$conf"
+    pg_ctlcluster "$version" main stop 2>/dev/null || true
+fi
 pg_ctlcluster "$version" main status >/dev/null || pg_ctlcluster "$version" main start
 
 as_postgres() { runuser -u postgres -- psql -v ON_ERROR_STOP=1 -qtA "$@"; }
