@@ -125,7 +125,7 @@ Partial Public Class rpt_DataTemperature
         If ConfigReport.ShowLang <> "T" Then
             Dim detail As Telerik.Reporting.Processing.DetailSection = TryCast(sender, Telerik.Reporting.Processing.DetailSection)
             Dim txtnname As Telerik.Reporting.Processing.TextBox = CType(Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(detail, "txtnname"), Telerik.Reporting.Processing.TextBox)
-            txtnname.Value = "=Fields.FnameE+'  '+ Fields.LnameE"
+            txtnname.Value = detail.DataObject("FnameE") & "  " & detail.DataObject("LnameE")
         End If
 
     End Sub

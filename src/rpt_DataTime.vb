@@ -126,7 +126,7 @@ Partial Public Class rpt_DataTime
         If ConfigReport.ShowLang <> "T" Then
             Dim detailSection As Telerik.Reporting.Processing.DetailSection = TryCast(sender, Telerik.Reporting.Processing.DetailSection)
             Dim txtnname As Telerik.Reporting.Processing.TextBox = DirectCast(Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(detailSection, "txtnname"), Telerik.Reporting.Processing.TextBox)
-            txtnname.Value = "=Fields.FnameE+'  '+ Fields.LnameE"
+            txtnname.Value = detailSection.DataObject("FnameE") & "  " & detailSection.DataObject("LnameE")
         End If
     End Sub
 

@@ -125,7 +125,7 @@ Partial Public Class rpt_TimeInOut
         If ConfigReport.ShowLang <> "T" Then
             Dim PageGroupCM As Telerik.Reporting.Processing.GroupSection = TryCast(sender, Telerik.Reporting.Processing.GroupSection)
             Dim txtnameG As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(PageGroupCM, "txtnameG")
-            txtnameG.Value = "=Fields.FnameE+'  '+ Fields.LnameE"
+            txtnameG.Value = PageGroupCM.DataObject("FnameE") & "  " & PageGroupCM.DataObject("LnameE")
         End If
     End Sub
 End Class

@@ -177,7 +177,7 @@ Partial Public Class rpt_TimePerson
             Dim groupsect1 As Telerik.Reporting.Processing.GroupSection = TryCast(sender, Telerik.Reporting.Processing.GroupSection)
 
             Dim txtnameG As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(groupsect1, "txtnameG")
-            txtnameG.Value = "=Fields.FnameE+'  '+ Fields.LnameE"
+            txtnameG.Value = groupsect1.DataObject("FnameE") & "  " & groupsect1.DataObject("LnameE")
 
         End If
 

@@ -157,7 +157,7 @@ Partial Public Class rpt_TimePersonAllday
 
             Dim txtnameG = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtnameG"), Processing.TextBox)
             ' Switches the name row to English name fields for each employee group.
-            txtnameG.Value = "=Fields.FnameE+'  '+ Fields.LnameE"
+            txtnameG.Value = CompanySection.DataObject("FnameE") & "  " & CompanySection.DataObject("LnameE")
         End If
 
     End Sub

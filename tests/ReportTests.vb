@@ -95,7 +95,8 @@ Public Class ReportTests
         Assert.Equal(10, result.Length)
     End Sub
 
-    ' Every report's handlers switch the headings and the names to English; no Thai text is left.
+    ' Every report's handlers switch the headings and the names to English; no Thai text and no
+    ' expression text is left.
     <Theory>
     <InlineData("rpt_DataTime", "Report DataTime Dec | Personnel ID | Personnel Card | Personnel Name | Time | Status | Verification | Device name")>
     <InlineData("rpt_TimePerson", "Report DataTime Dec | Personnel ID | Personnel Name | Time1 | Time2 | Time3 | Time4 | Time5 | Time6 | Time7 | Time8 | Time9 | Time10 | Total")>
@@ -110,6 +111,7 @@ Public Class ReportTests
 
         Assert.Equal(headings, Lines(text)(0))
         Assert.Contains("Somchai  Jaidee", text)
+        Assert.DoesNotContain("Fields.", text)
         Assert.DoesNotMatch("[\u0E00-\u0E7F]", text)
     End Sub
 

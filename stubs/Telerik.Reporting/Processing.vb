@@ -5,6 +5,8 @@ Namespace Processing
     Public Class ReportItem
         Public Property Name As String
         Public ReadOnly Property Items As New List(Of ReportItem)
+        ' The row that a section is bound to (a group's first row); Nothing on a page section.
+        Public Property DataObject As DataRow
     End Class
 
     Public Class Report

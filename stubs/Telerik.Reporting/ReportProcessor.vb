@@ -79,15 +79,17 @@ Namespace Processing
             If section.PageBreak = PageBreak.After Then pages.Add(New List(Of String))
         End Sub
 
-        ' Raises the handlers of a visible section and of its text boxes, then adds the values of the
+        ' Evaluates the text boxes of a visible section and raises the handlers of the section and of
+        ' its boxes; a value that a handler sets is shown as it is. Then adds the values of the
         ' visible text boxes, top first and then left, as one line. Tops are compared to the nearest
         ' point, so that boxes set a hair apart on one row keep their order from the left.
         Private Sub AddLine(lines As List(Of String), section As ReportSection, processed As ReportItem, scope As ExpressionScope)
             If section Is Nothing OrElse Not section.Visible Then Return
             processed.Name = section.Name
+            processed.DataObject = scope.Rows.FirstOrDefault()
             Dim boxes = section.Items.OfType(Of Telerik.Reporting.TextBox).ToList()
             For Each box In boxes
-                processed.Items.Add(New TextBox With {.Name = box.Name, .Value = box.Value})
+                processed.Items.Add(New TextBox With {.Name = box.Name, .Value = scope.Evaluate(box.Value)})
             Next
             section.OnItemDataBinding(processed)
             For i = 0 To boxes.Count - 1
@@ -98,7 +100,7 @@ Namespace Processing
                 Where(Function(item) item.box.Visible).
                 OrderBy(Function(item) Math.Round(item.box.Location.Y.Points)).ThenBy(Function(item) item.box.Location.X.Points).ToList()
             If shown.Count = 0 Then Return
-            lines.Add(String.Join(" | ", shown.Select(Function(item) FormatValue(scope.Evaluate(item.Value), item.box.Format))))
+            lines.Add(String.Join(" | ", shown.Select(Function(item) FormatValue(item.Value, item.box.Format))))
         End Sub
 
         Private Function FormatValue(value As Object, format As String) As String
