@@ -32,7 +32,7 @@ Partial Public Class rpt_DataTime
         If GroupCm1_NewPageAfter = True Then
             ' The break comes after the group footer, so each group starts on a new page. It still
             ' applies when the group header is hidden.
-            CType(Me.groupFooterSection, ReportSection).PageBreak = PageBreak.After
+            Me.groupFooterSection.PageBreak = PageBreak.After
         End If
         ' The designer grouping is removed and GroupNameTree is added, so the group keeps exactly
         ' one grouping even though this runs on every data binding. Groups(0) must already hold a

@@ -49,16 +49,16 @@ Partial Public Class rpt_TimePerson
         ' Without this flag the ten punch columns keep the HH:mm format, so 08:15:42 prints as
         ' 08:15.
         If UseSecound = True Then
-            CType(Me.TextBox8, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox9, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox10, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox11, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox12, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox13, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox14, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox15, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox16, TextItemBase).Format = "{0:HH:mm:ss}"
-            CType(Me.TextBox17, TextItemBase).Format = "{0:HH:mm:ss}"
+            Me.TextBox8.Format = "{0:HH:mm:ss}"
+            Me.TextBox9.Format = "{0:HH:mm:ss}"
+            Me.TextBox10.Format = "{0:HH:mm:ss}"
+            Me.TextBox11.Format = "{0:HH:mm:ss}"
+            Me.TextBox12.Format = "{0:HH:mm:ss}"
+            Me.TextBox13.Format = "{0:HH:mm:ss}"
+            Me.TextBox14.Format = "{0:HH:mm:ss}"
+            Me.TextBox15.Format = "{0:HH:mm:ss}"
+            Me.TextBox16.Format = "{0:HH:mm:ss}"
+            Me.TextBox17.Format = "{0:HH:mm:ss}"
         End If
 
 
