@@ -21,8 +21,7 @@ Partial Public Class rpt_DataTemperature
 
     Public Sub ShowGroupReport()
         ' Formats dates and times as en-US, whatever the culture of the thread.
-        Dim myCultureInfo = New System.Globalization.CultureInfo("en-US")
-        Me.Culture = myCultureInfo
+        Me.Culture = New System.Globalization.CultureInfo("en-US")
         If ShowGroupCm1 = False Then
             Me.groupHeaderSection.Visible = False
             ' Zero heights let a hidden group take no space on the page.
