@@ -96,12 +96,12 @@ Partial Public Class rpt_DataTemperature
 
     Private Sub pageHeaderSection1_ItemDataBinding(sender As System.Object, e As System.EventArgs) Handles pageHeaderSection1.ItemDataBinding
         Dim CurrentPageSection As Telerik.Reporting.Processing.PageSection = TryCast(sender, Telerik.Reporting.Processing.PageSection)
-        Dim RObject As Telerik.Reporting.Processing.TextBox = CType(Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(CurrentPageSection, "Txt_ReportName"), Telerik.Reporting.Processing.TextBox)
+        Dim Txt_ReportName As Telerik.Reporting.Processing.TextBox = CType(Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(CurrentPageSection, "Txt_ReportName"), Telerik.Reporting.Processing.TextBox)
         ' Sets the Thai title on every page first. Non-Thai languages then overwrite it.
-        RObject.Value = "รายงานข้อมูลดิบ " & ShowTxtReport
+        Txt_ReportName.Value = "รายงานข้อมูลดิบ " & ShowTxtReport
         ' Option Compare Text makes "t" count as Thai too. Any other value gives English headers.
         If ConfigReport.ShowLang <> "T" Then
-            RObject.Value = "Report DataTime " & ShowTxtReport
+            Txt_ReportName.Value = "Report DataTime " & ShowTxtReport
             Dim txtPersonCodeH As Telerik.Reporting.Processing.TextBox = CType(Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(CurrentPageSection, "txtPersonCodeH"), Telerik.Reporting.Processing.TextBox)
             Dim txtPersonCardIDH As Telerik.Reporting.Processing.TextBox = CType(Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(CurrentPageSection, "txtPersonCardIDH"), Telerik.Reporting.Processing.TextBox)
             Dim txtnameH As Telerik.Reporting.Processing.TextBox = CType(Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(CurrentPageSection, "txtnameH"), Telerik.Reporting.Processing.TextBox)

@@ -95,18 +95,18 @@ Partial Public Class rpt_TimeInOut
     End Sub
 
     Private Sub pageHeaderSection1_ItemDataBinding(sender As Object, e As EventArgs) Handles pageHeaderSection1.ItemDataBinding
-        Dim PageReportHeader As Telerik.Reporting.Processing.PageSection = TryCast(sender, Telerik.Reporting.Processing.PageSection)
+        Dim pageSection As Telerik.Reporting.Processing.PageSection = TryCast(sender, Telerik.Reporting.Processing.PageSection)
         ' The names passed to GetChildByName must match the designer names. A renamed item returns
         ' Nothing and then fails on .Value.
-        Dim hd1 As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(PageReportHeader, "Txt_ReportName")
-        hd1.Value = "รายงานข้อมูลดิบ " & ShowTxtReport
+        Dim Txt_ReportName As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(pageSection, "Txt_ReportName")
+        Txt_ReportName.Value = "รายงานข้อมูลดิบ " & ShowTxtReport
         If ConfigReport.ShowLang <> "T" Then
-            hd1.Value = "Report DataTime " & ShowTxtReport
+            Txt_ReportName.Value = "Report DataTime " & ShowTxtReport
 
-            Dim txtPersonCodeH As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(PageReportHeader, "txtPersonCodeH")
-            Dim txtnameH As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(PageReportHeader, "txtnameH")
-            Dim txtT1H As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(PageReportHeader, "txtT1H")
-            Dim txtT2H As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(PageReportHeader, "txtT2H")
+            Dim txtPersonCodeH As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(pageSection, "txtPersonCodeH")
+            Dim txtnameH As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(pageSection, "txtnameH")
+            Dim txtT1H As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(pageSection, "txtT1H")
+            Dim txtT2H As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(pageSection, "txtT2H")
 
             txtPersonCodeH.Value = "Personnel ID"
             txtnameH.Value = "Personnel Name"
@@ -123,9 +123,9 @@ Partial Public Class rpt_TimeInOut
 
     Private Sub groupHeaderSection1_ItemDataBinding(sender As Object, e As EventArgs) Handles groupHeaderSection1.ItemDataBinding
         If ConfigReport.ShowLang <> "T" Then
-            Dim PageGroupCM As Telerik.Reporting.Processing.GroupSection = TryCast(sender, Telerik.Reporting.Processing.GroupSection)
-            Dim txtnameG As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(PageGroupCM, "txtnameG")
-            txtnameG.Value = PageGroupCM.DataObject("FnameE") & "  " & PageGroupCM.DataObject("LnameE")
+            Dim groupSection As Telerik.Reporting.Processing.GroupSection = TryCast(sender, Telerik.Reporting.Processing.GroupSection)
+            Dim txtnameG As Telerik.Reporting.Processing.TextBox = Telerik.Reporting.Processing.ElementTreeHelper.GetChildByName(groupSection, "txtnameG")
+            txtnameG.Value = groupSection.DataObject("FnameE") & "  " & groupSection.DataObject("LnameE")
         End If
     End Sub
 End Class

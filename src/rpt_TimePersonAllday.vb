@@ -101,28 +101,28 @@ Partial Public Class rpt_TimePersonAllday
 
 
     Private Sub pageHeaderSection1_ItemDataBinding(sender As Object, e As EventArgs) Handles pageHeaderSection1.ItemDataBinding
-        Dim CompanySection = TryCast(sender, Processing.PageSection)
+        Dim pageSection = TryCast(sender, Processing.PageSection)
         ' Items are looked up by designer name. Renaming one makes this return Nothing, and the
         ' assignment below then throws.
-        Dim Txt_ReportName = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "Txt_ReportName"), Processing.TextBox)
+        Dim Txt_ReportName = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "Txt_ReportName"), Processing.TextBox)
         ' This runs for every page and overrides the title that Lang sets. The Thai title is
         ' written first, and any ShowLang other than "T" replaces it with English.
         Txt_ReportName.Value = "รายงานข้อมูลดิบ " + ShowTxtReport
         If Not ConfigReport.ShowLang = "T" Then
             Txt_ReportName.Value = "Report DataTime " + ShowTxtReport
-            Dim txtPersonCodeH = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtPersonCodeH"), Processing.TextBox)
-            Dim txtnameH = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtnameH"), Processing.TextBox)
-            Dim txtT1 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT1"), Processing.TextBox)
-            Dim txtT2 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT2"), Processing.TextBox)
-            Dim txtT3 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT3"), Processing.TextBox)
-            Dim txtT4 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT4"), Processing.TextBox)
-            Dim txtT5 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT5"), Processing.TextBox)
-            Dim txtT6 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT6"), Processing.TextBox)
-            Dim txtT7 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT7"), Processing.TextBox)
-            Dim txtT8 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT8"), Processing.TextBox)
-            Dim txtT9 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT9"), Processing.TextBox)
-            Dim txtT10 = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtT10"), Processing.TextBox)
-            Dim txtTotalH = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtTotalH"), Processing.TextBox)
+            Dim txtPersonCodeH = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtPersonCodeH"), Processing.TextBox)
+            Dim txtnameH = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtnameH"), Processing.TextBox)
+            Dim txtT1 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT1"), Processing.TextBox)
+            Dim txtT2 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT2"), Processing.TextBox)
+            Dim txtT3 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT3"), Processing.TextBox)
+            Dim txtT4 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT4"), Processing.TextBox)
+            Dim txtT5 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT5"), Processing.TextBox)
+            Dim txtT6 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT6"), Processing.TextBox)
+            Dim txtT7 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT7"), Processing.TextBox)
+            Dim txtT8 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT8"), Processing.TextBox)
+            Dim txtT9 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT9"), Processing.TextBox)
+            Dim txtT10 = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtT10"), Processing.TextBox)
+            Dim txtTotalH = DirectCast(ElementTreeHelper.GetChildByName(pageSection, "txtTotalH"), Processing.TextBox)
 
             ' These labels are set on the processed copy for each page. They differ from the ones
             ' written in Lang.
@@ -153,11 +153,11 @@ Partial Public Class rpt_TimePersonAllday
 
     Private Sub groupHeaderSection1_ItemDataBinding(sender As Object, e As EventArgs) Handles groupHeaderSection1.ItemDataBinding
         If Not ConfigReport.ShowLang = "T" Then
-            Dim CompanySection = TryCast(sender, Processing.GroupSection)
+            Dim groupSection = TryCast(sender, Processing.GroupSection)
 
-            Dim txtnameG = DirectCast(ElementTreeHelper.GetChildByName(CompanySection, "txtnameG"), Processing.TextBox)
+            Dim txtnameG = DirectCast(ElementTreeHelper.GetChildByName(groupSection, "txtnameG"), Processing.TextBox)
             ' Switches the name row to English name fields for each employee group.
-            txtnameG.Value = CompanySection.DataObject("FnameE") & "  " & CompanySection.DataObject("LnameE")
+            txtnameG.Value = groupSection.DataObject("FnameE") & "  " & groupSection.DataObject("LnameE")
         End If
 
     End Sub
